@@ -74,9 +74,10 @@ Partial Public Class Form1
         LabelProgram.Text = "verifying"
         Application.DoEvents()
 
-        ' The read-back is decoded to the same string form and then re-encoded below, so both
-        ' sides compare in one byte layout.
-        Dim verifyDataString As String = ConvertAvrEepDataToString_pcdi10v(ReadAllEep(512))
+        ' The read-back is decoded to the same string form and then re-encoded below with the
+        ' pair of the model written above, so both sides compare in one byte layout.
+        Dim verifyDataString As String = ReadAllEep(512)
+        If TextBoxAVRconnect.Text = "PCDI-10" Then verifyDataString = ConvertAvrEepDataToString_pcdi10(verifyDataString) Else verifyDataString = ConvertAvrEepDataToString_pcdi10v(verifyDataString)
 
         ' Upper bound 2048 gives 2049 elements. Only the first 2048 bytes are copied, so the check
         ' below covers everything only while dataArraySize is at most 2048.
@@ -90,7 +91,7 @@ Partial Public Class Form1
 
         ' This overwrites dataArray with the read-back, which is why the written bytes were copied
         ' first.
-        ConvertAvrStringToEepData_pcdi10V(verifyDataString)
+        If TextBoxAVRconnect.Text = "PCDI-10" Then ConvertAvrStringToEepData_pcdi10(verifyDataString) Else ConvertAvrStringToEepData_pcdi10V(verifyDataString)
 
         'Verify:
         For i As UInteger = 0 To dataArraySize - 1
