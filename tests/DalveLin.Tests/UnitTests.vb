@@ -54,6 +54,15 @@ Public Class UnitTests
         Assert.Equal(If(device = 102, 300D, 100D), MainForm.PvClosePosition.Value)
     End Sub
 
+    <Fact>
+    Public Sub ReadSaysErrorWhenTheUnitDoesNotAnswer()
+        Plug(102, NewEeprom(), "FTSTUB_SILENT=E")
+
+        Raise(MainForm, "ButtonRead_Click")
+
+        Assert.Equal("error", MainForm.LabelRead.Text)
+    End Sub
+
     <Theory>
     <InlineData(101)>
     <InlineData(102)>
@@ -114,5 +123,18 @@ Public Class UnitTests
 
         Assert.True(monitor.IsDisposed)
         Assert.True(MainForm.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub MonitorGivesTheMainWindowBackWhenTheUnitStopsAnswering()
+        Plug(102, Nothing, "FTSTUB_SILENT=R")
+        Dim monitor As FormMonitor = Global.DalveLin.My.MyProject.Forms.FormMonitor
+        Raise(MainForm, "ConnectToolStripMenuItem_Click")
+        monitor.Timer1.Enabled = False
+
+        Raise(monitor, "Timer1_Tick")
+
+        Assert.True(monitor.IsDisposed)
+        Assert.True(MainForm.Enabled And MainForm.Timer1.Enabled)
     End Sub
 End Class
