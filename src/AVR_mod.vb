@@ -98,9 +98,9 @@ Module AVR_mod
     ''' did not answer.
     ''' </summary>
     Public Function ReadAllEep(ByVal count As UInt16) As String
+        Dim memory(count - 1) As Byte
         AVR_SetAddress(0)
-        If comErr = 1 Then Return New String("0"c, (count - EepDataStart) * 2)
-        Dim memory As Byte() = AvrCommand(New Byte() {AscW("E"), count And 255, count >> 8}, count)
+        If comErr = 0 Then memory = AvrCommand(New Byte() {AscW("E"), count And 255, count >> 8}, count)
         Return BitConverter.ToString(memory, EepDataStart).Replace("-", "")
     End Function
 End Module
