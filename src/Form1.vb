@@ -62,6 +62,23 @@ Partial Public Class Form1
     Friend WithEvents PvMap As System.Windows.Forms.NumericUpDown
 
     ''' <summary>
+    ''' For Mono's NumericUpDown: a change of its text that follows one that left the text as it was
+    ''' is not marked as an edit, so it is never parsed into Value. Marking each change as an edit
+    ''' makes every NumericUpDown of the window parse its text as on .NET, where this changes nothing.
+    ''' </summary>
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim userEdit As System.Reflection.PropertyInfo = GetType(UpDownBase).GetProperty("UserEdit", System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance)
+        Dim pending As New Stack(Of Control)(Controls.Cast(Of Control)())
+        Do While pending.Count > 0
+            Dim control As Control = pending.Pop()
+            If TypeOf control Is NumericUpDown Then AddHandler control.TextChanged, Sub(edited, args) userEdit.SetValue(edited, True, Nothing)
+            For Each child As Control In control.Controls
+                pending.Push(child)
+            Next
+        Loop
+    End Sub
+
+    ''' <summary>
     ''' Chooses the model to save as: a connected device's version wins over the product picked in
     ''' the label.
     ''' </summary>

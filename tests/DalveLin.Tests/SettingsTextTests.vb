@@ -99,6 +99,58 @@ Public Class SettingsTextTests
         Assert.Equal(654D, MainForm.PvOpenPosition.Value)
     End Sub
 
+    ''' <summary>A PCDI-10V file as Save As writes it, with lines in place of those of the same key.</summary>
+    Private Function ZeeFileWith(ParamArray lines As String()) As String
+        SelectProduct("PCDI-10V")
+        Dim file As String = NewZeeFile()
+        SaveAs(file)
+        IO.File.WriteAllLines(file, IO.File.ReadAllLines(file).Select(Function(line) If(lines.FirstOrDefault(Function(given) given.Substring(0, 3) = line.Substring(0, 3)), line)))
+        Return file
+    End Function
+
+    <Fact>
+    Public Sub OpenOfASecondFileReplacesTheFirstForSaveAs()
+        Dim first As String = ZeeFileWith("05: 21.5 <static angle>", "0c: 600 1600 2600 3600 4600 5600 6600 7600 8600 9600 <ign rev #1>", "0e: 6 10 <nr ign points>", "14: 333 <pv close>")
+        Dim second As String = ZeeFileWith("05: 25.5 <static angle>", "0c: 700 1700 2700 3700 4700 5700 6700 7700 8700 9700 <ign rev #1>", "0e: 8 5 <nr ign points>", "14: 444 <pv close>")
+        Open(first)
+        Assert.Null(Open(second))
+        Dim saved As String = NewZeeFile()
+
+        SaveAs(saved)
+
+        Assert.Equal(IO.File.ReadAllLines(second), IO.File.ReadAllLines(saved))
+    End Sub
+
+    <Fact>
+    Public Sub PlusAndMinusMoveEveryPointOfTheirMap()
+        Open(ZeeFileWith("0a: 10.1 11.1 12.1 13.1 14.1 15.1 16.1 17.1 18.1 19.3 <ign angle #1>", "0b: 20.5 21.5 22.5 23.5 24.5 25.5 26.5 27.5 28.5 29.5 <ign angle #2>"))
+        For click As Integer = 1 To 3
+            Raise(MainForm, "ButtonPlusIgn1_Click")
+        Next
+        Raise(MainForm, "ButtonMinusIgn2_Click")
+        Dim saved As String = NewZeeFile()
+
+        SaveAs(saved)
+
+        Dim lines As String() = IO.File.ReadAllLines(saved)
+        Assert.Contains("0a: 10.4 11.4 12.4 13.4 14.4 15.4 16.4 17.4 18.4 19.6 <ign angle #1>", lines)
+        Assert.Contains("0b: 20.4 21.4 22.4 23.4 24.4 25.4 26.4 27.4 28.4 29.4 <ign angle #2>", lines)
+    End Sub
+
+    <Fact>
+    Public Sub NrOfPointsEnablesTheFieldsUpToThatPoint()
+        Open(ZeeFileWith("0e: 6 10 <nr ign points>", "18: 8 8 8 8 8 <nr pv points>"))
+
+        MainForm.NrIgnPoints1.Text = "7"
+        MainForm.NrPvPoints1.Text = "4"
+
+        Dim form As Form1 = MainForm
+        Assert.Equal({True, True, True, False, False, False}, {form.IgnRpmPoint5Map1, form.IgnRpmPoint6Map1, form.IgnRpmPoint7Map1, form.IgnRpmPoint8Map1, form.IgnRpmPoint9Map1, form.IgnRpmPoint10Map1}.Select(Function(field) field.Enabled))
+        Assert.Equal({True, True, True, False, False, False}, {form.IgnAnglePoint5Map1, form.IgnAnglePoint6Map1, form.IgnAnglePoint7Map1, form.IgnAnglePoint8Map1, form.IgnAnglePoint9Map1, form.IgnAnglePoint10Map1}.Select(Function(field) field.Enabled))
+        Assert.Equal({True, True, False, False, False, False}, {form.PvRpmPoint3Map1, form.PvRpmPoint4Map1, form.PvRpmPoint5Map1, form.PvRpmPoint6Map1, form.PvRpmPoint7Map1, form.PvRpmPoint8Map1}.Select(Function(field) field.Enabled))
+        Assert.Equal({True, True, False, False, False, False}, {form.PvAnglePoint3Map1, form.PvAnglePoint4Map1, form.PvAnglePoint5Map1, form.PvAnglePoint6Map1, form.PvAnglePoint7Map1, form.PvAnglePoint8Map1}.Select(Function(field) field.Enabled))
+    End Sub
+
     <Fact>
     Public Sub SelectProductSetsTheLabelAndThePvTab()
         SelectProduct("PCDI-10")

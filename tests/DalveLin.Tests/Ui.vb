@@ -8,8 +8,10 @@ Imports System.Reflection
 ''' the adapter and unit stand-in in stubs/ through its settings.
 ''' </summary>
 Module Ui
+    ''' <summary>Form1's default instance, shown as at the program's start, which runs its Load.</summary>
     Public ReadOnly Property MainForm As Form1
         Get
+            If Not Global.DalveLin.My.MyProject.Forms.Form1.Created Then Global.DalveLin.My.MyProject.Forms.Form1.Show()
             Return Global.DalveLin.My.MyProject.Forms.Form1
         End Get
     End Property
