@@ -89,6 +89,7 @@ ErrLoop:
         ' Did exit button click ?
         If ExitButton = 1 Then
             ' Close window
+            GoTo CloseWindow
         Else
             ' Enable timers
             Timer1.Enabled = True
@@ -102,6 +103,7 @@ ExitErr:
         If el < 10 Then GoTo ErrLoop
 
         ' Communication down
+CloseWindow:
         ' Disable timer
         Timer1.Enabled = False
         Form1.Enabled = True

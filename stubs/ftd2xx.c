@@ -16,6 +16,7 @@
  *                    opens; writes to live data are kept until it closes
  *   FTSTUB_SILENT    command letters that the unit does not answer, e.g. "W"
  *   FTSTUB_WORN      an EEPROM address whose cell keeps its old value when written
+ *   FTSTUB_LOG       file that the letter of each command sent to the unit is added to
  */
 #include <stdio.h>
 #include <stdlib.h>
@@ -85,9 +86,11 @@ static unsigned length(unsigned char letter)
 
 static void run(void)
 {
-    const char *silent = getenv("FTSTUB_SILENT");
+    const char *silent = getenv("FTSTUB_SILENT"), *log = getenv("FTSTUB_LOG");
     unsigned char letter = command[0];
     unsigned a, b, count;
+    FILE *file;
+    if (log && *log && (file = fopen(log, "ab"))) { fputc(letter, file); fclose(file); }
     if (!setting("FTSTUB_UNIT", 1) || (silent && strchr(silent, letter))) return;
     switch (letter) {
     case 'I':

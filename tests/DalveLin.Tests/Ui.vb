@@ -66,7 +66,7 @@ Module Ui
     ''' and lets Form1's timer find the adapter and the unit again.
     ''' </summary>
     Public Sub Plug(ByVal device As Integer, ByVal eeprom As String, ParamArray settings As String())
-        For Each setting As String In {"FTSTUB_ADAPTER=1", "FTSTUB_UNIT=1", "FTSTUB_DEVICE=" & device, "FTSTUB_EEPROM=" & eeprom, "FTSTUB_SOFTWARE=", "FTSTUB_LIVE=", "FTSTUB_SILENT=", "FTSTUB_WORN="}.Concat(settings)
+        For Each setting As String In {"FTSTUB_ADAPTER=1", "FTSTUB_UNIT=1", "FTSTUB_DEVICE=" & device, "FTSTUB_EEPROM=" & eeprom, "FTSTUB_SOFTWARE=", "FTSTUB_LIVE=", "FTSTUB_SILENT=", "FTSTUB_WORN=", "FTSTUB_LOG="}.Concat(settings)
             Environment.SetEnvironmentVariable(setting.Split("="c)(0), setting.Split("="c)(1))
         Next
         FT_Close(ftHandle)

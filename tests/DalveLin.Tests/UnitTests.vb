@@ -126,6 +126,24 @@ Public Class UnitTests
     End Sub
 
     <Fact>
+    Public Sub MonitorClosesAfterThePollDuringWhichExitWasPressed()
+        Dim log As String = IO.Path.GetTempFileName()
+        Plug(102, Nothing, "FTSTUB_LOG=" & log)
+        Dim monitor As FormMonitor = Global.DalveLin.My.MyProject.Forms.FormMonitor
+        Raise(MainForm, "ConnectToolStripMenuItem_Click")
+        ' A poll runs with the window's timer off; Exit then leaves the closing to it.
+        monitor.Timer1.Enabled = False
+        monitor.Button_Exit.PerformClick()
+
+        Raise(monitor, "Timer1_Tick")
+
+        Assert.True(monitor.IsDisposed)
+        Assert.True(MainForm.Enabled And MainForm.Timer1.Enabled)
+        ' One poll sets the address three times.
+        Assert.Equal(3, IO.File.ReadAllText(log).Count(Function(letter) letter = "A"c))
+    End Sub
+
+    <Fact>
     Public Sub MonitorGivesTheMainWindowBackWhenTheUnitStopsAnswering()
         Plug(102, Nothing, "FTSTUB_SILENT=R")
         Dim monitor As FormMonitor = Global.DalveLin.My.MyProject.Forms.FormMonitor
