@@ -107,7 +107,7 @@ Public Class UnitTests
     <InlineData(102)>
     Public Sub MonitorShowsTheLiveValues(ByVal device As Integer)
         ' RPM 4500, angle 12.3, PV 55 %, maps 2 and 3, shift light on, rev limit, PV error 2.
-        Plug(device, Nothing, "FTSTUB_LIVE=94117B0037000203000000000101 02".Replace(" ", ""))
+        Plug(device, Nothing, "FTSTUB_LIVE=94117B003700020300000000010102")
         Dim monitor As FormMonitor = Global.DalveLin.My.MyProject.Forms.FormMonitor
         Raise(MainForm, "ConnectToolStripMenuItem_Click")
         monitor.Timer1.Enabled = False
