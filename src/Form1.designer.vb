@@ -863,9 +863,9 @@ Partial Class Form1
     '
     Me.IgnAnglePoint7Map2.DecimalPlaces = 1
     Me.IgnAnglePoint7Map2.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
-    InitializeComponentPart2()
-    InitializeComponentPart3()
-    InitializeComponentPart4()
-    InitializeComponentPart5()
+    InitializeIgnMaps()
+    InitializePvTab()
+    InitializePvMaps()
+    InitializeStatusAndForm()
   End Sub
 End Class

@@ -5,7 +5,7 @@ Partial Class Form1
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart2()
+    Private Sub InitializeIgnMaps()
         Me.IgnAnglePoint7Map2.Location = New System.Drawing.Point(376, 87)
         Me.IgnAnglePoint7Map2.Maximum = New Decimal(New Integer() {85, 0, 0, 0})
         Me.IgnAnglePoint7Map2.Name = "IgnAnglePoint7Map2"

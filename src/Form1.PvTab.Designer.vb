@@ -5,7 +5,7 @@ Partial Class Form1
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart3()
+    Private Sub InitializePvTab()
         Me.IgnRpmPoint7Map1.Value = New Decimal(New Integer() {8000, 0, 0, 0})
         Me.Label16.AutoSize = True
         Me.Label16.Location = New System.Drawing.Point(495, 45)
