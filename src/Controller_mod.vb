@@ -857,12 +857,12 @@ Module Controller_mod
         tempUInt16 = GetDataLength(dataString, tempUInt32)
         ' The text is assigned to the Byte unscaled. Fractions are rounded to even, and values
         ' outside 0..255 throw.
-        dataArray(6) = CStr(dataString.Substring(tempUInt32, tempUInt16))
+        dataArray(6) = dataString.Substring(tempUInt32, tempUInt16)
 
         'nr ign setting
         tempUInt32 = GetDataPosition(dataString, "09:", 0)
         tempUInt16 = GetDataLength(dataString, tempUInt32)
-        dataArray(7) = CStr(dataString.Substring(tempUInt32, tempUInt16))
+        dataArray(7) = dataString.Substring(tempUInt32, tempUInt16)
 
         '10x170
         For x = 0 To 9
@@ -946,7 +946,7 @@ Module Controller_mod
         tempUInt16 = GetDataLength(dataString, tempUInt32)
         ' The text holds "0" or "1" as written by CollectData. Any number 0..255 would be stored
         ' as it stands.
-        dataArray(103) = CStr(dataString.Substring(tempUInt32, tempUInt16))
+        dataArray(103) = dataString.Substring(tempUInt32, tempUInt16)
 
         'advance
         tempUInt32 = GetDataPosition(dataString, "12:", 0)
@@ -962,7 +962,7 @@ Module Controller_mod
         'pv map sw
         tempUInt32 = GetDataPosition(dataString, "13:", 0)
         tempUInt16 = GetDataLength(dataString, tempUInt32)
-        dataArray(106) = CStr(dataString.Substring(tempUInt32, tempUInt16))
+        dataArray(106) = dataString.Substring(tempUInt32, tempUInt16)
 
         'pv close
         tempUInt32 = GetDataPosition(dataString, "14:", 0)
@@ -984,12 +984,12 @@ Module Controller_mod
         'pv deviation
         tempUInt32 = GetDataPosition(dataString, "16:", 0)
         tempUInt16 = GetDataLength(dataString, tempUInt32)
-        dataArray(111) = CStr(dataString.Substring(tempUInt32, tempUInt16))
+        dataArray(111) = dataString.Substring(tempUInt32, tempUInt16)
 
         'pv test sw
         tempUInt32 = GetDataPosition(dataString, "17:", 0)
         tempUInt16 = GetDataLength(dataString, tempUInt32)
-        dataArray(112) = CStr(dataString.Substring(tempUInt32, tempUInt16))
+        dataArray(112) = dataString.Substring(tempUInt32, tempUInt16)
         ' This constant byte at 113 sits between pv test and the point counts. It is not taken
         ' from the text, and the reader skips characters 222..223 that hold it.
         dataArray(113) = 2
@@ -999,7 +999,7 @@ Module Controller_mod
             tempUInt32 = GetDataPosition(dataString, "18:", x)
             tempUInt16 = GetDataLength(dataString, tempUInt32)
             ' The five counts go to 114..118 in text order.
-            dataArray((x) + 114) = CStr(dataString.Substring(tempUInt32, tempUInt16))
+            dataArray((x) + 114) = dataString.Substring(tempUInt32, tempUInt16)
         Next
         ' This constant byte at 119 follows the five point counts. It is not taken from the text,
         ' and the reader skips it.
@@ -1020,35 +1020,35 @@ Module Controller_mod
             ' not in tenths. Any fraction is rounded to even, and values outside 0..255 throw.
             tempUInt32 = GetDataPosition(dataString, "19:", x)
             tempUInt16 = GetDataLength(dataString, tempUInt32)
-            dataArray(x + 127) = CStr(dataString.Substring(tempUInt32, tempUInt16))
+            dataArray(x + 127) = dataString.Substring(tempUInt32, tempUInt16)
         Next
 
         'pv angle 3
         For x = 0 To 7
             tempUInt32 = GetDataPosition(dataString, "1a:", x)
             tempUInt16 = GetDataLength(dataString, tempUInt32)
-            dataArray(x + 135) = CStr(dataString.Substring(tempUInt32, tempUInt16))
+            dataArray(x + 135) = dataString.Substring(tempUInt32, tempUInt16)
         Next
 
         'pv angle 4
         For x = 0 To 7
             tempUInt32 = GetDataPosition(dataString, "1b:", x)
             tempUInt16 = GetDataLength(dataString, tempUInt32)
-            dataArray(x + 143) = CStr(dataString.Substring(tempUInt32, tempUInt16))
+            dataArray(x + 143) = dataString.Substring(tempUInt32, tempUInt16)
         Next
 
         'pv angle 5
         For x = 0 To 7
             tempUInt32 = GetDataPosition(dataString, "1c:", x)
             tempUInt16 = GetDataLength(dataString, tempUInt32)
-            dataArray(x + 151) = CStr(dataString.Substring(tempUInt32, tempUInt16))
+            dataArray(x + 151) = dataString.Substring(tempUInt32, tempUInt16)
         Next
 
         'pv angle 6
         For x = 0 To 7
             tempUInt32 = GetDataPosition(dataString, "1d:", x)
             tempUInt16 = GetDataLength(dataString, tempUInt32)
-            dataArray(x + 159) = CStr(dataString.Substring(tempUInt32, tempUInt16))
+            dataArray(x + 159) = dataString.Substring(tempUInt32, tempUInt16)
         Next
 
         'pv rpm 1 
@@ -1134,12 +1134,12 @@ Module Controller_mod
         'pulse per rev
         tempUInt32 = GetDataPosition(dataString, "08:", 0)
         tempUInt16 = GetDataLength(dataString, tempUInt32)
-        dataArray(6) = CStr(dataString.Substring(tempUInt32, tempUInt16))
+        dataArray(6) = dataString.Substring(tempUInt32, tempUInt16)
 
         'nr ign setting
         tempUInt32 = GetDataPosition(dataString, "09:", 0)
         tempUInt16 = GetDataLength(dataString, tempUInt32)
-        dataArray(7) = CStr(dataString.Substring(tempUInt32, tempUInt16))
+        dataArray(7) = dataString.Substring(tempUInt32, tempUInt16)
 
         ' 10x170
         For x = 0 To 9
@@ -1207,7 +1207,7 @@ Module Controller_mod
         'ign map switch
         tempUInt32 = GetDataPosition(dataString, "11:", 0)
         tempUInt16 = GetDataLength(dataString, tempUInt32)
-        dataArray(103) = CStr(dataString.Substring(tempUInt32, tempUInt16))
+        dataArray(103) = dataString.Substring(tempUInt32, tempUInt16)
 
         'advance
         tempUInt32 = GetDataPosition(dataString, "12:", 0)
@@ -1236,27 +1236,27 @@ Module Controller_mod
         TempUint16 = GetDataLength(avrDataString, TempUint32)
         ' The text goes in exactly as it appears in avrDataString, so the rpm fields receive full
         ' rpm such as "9500".
-        Form1.StaticAngle.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
+        Form1.StaticAngle.Text = avrDataString.Substring(TempUint32, TempUint16)
 
         ' rev limit
         TempUint32 = GetDataPosition(avrDataString, "06:", 0)
         TempUint16 = GetDataLength(avrDataString, TempUint32)
-        Form1.RevLimit.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
+        Form1.RevLimit.Text = avrDataString.Substring(TempUint32, TempUint16)
 
         ' delay comp
         TempUint32 = GetDataPosition(avrDataString, "07:", 0)
         TempUint16 = GetDataLength(avrDataString, TempUint32)
-        Form1.DelayComp.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
+        Form1.DelayComp.Text = avrDataString.Substring(TempUint32, TempUint16)
 
         ' pulse per rev
         TempUint32 = GetDataPosition(avrDataString, "08:", 0)
         TempUint16 = GetDataLength(avrDataString, TempUint32)
-        Form1.PulsesPerRev.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
+        Form1.PulsesPerRev.Text = avrDataString.Substring(TempUint32, TempUint16)
 
         'ign settings nr
         TempUint32 = GetDataPosition(avrDataString, "09:", 0)
         TempUint16 = GetDataLength(avrDataString, TempUint32)
-        Form1.IgnitionMap.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
+        Form1.IgnitionMap.Text = avrDataString.Substring(TempUint32, TempUint16)
 
         'ign angle map 1
         Dim x As Byte
@@ -1266,85 +1266,85 @@ Module Controller_mod
             TempUint16 = GetDataLength(avrDataString, TempUint32)
             ' Exactly one branch matches per pass, so x picks the control. All ten values of the
             ' line are looked up even when EnablePoints has disabled some of the controls.
-            If x = 0 Then Form1.IgnAnglePoint1Map1.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 1 Then Form1.IgnAnglePoint2Map1.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 2 Then Form1.IgnAnglePoint3Map1.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 3 Then Form1.IgnAnglePoint4Map1.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 4 Then Form1.IgnAnglePoint5Map1.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 5 Then Form1.IgnAnglePoint6Map1.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 6 Then Form1.IgnAnglePoint7Map1.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 7 Then Form1.IgnAnglePoint8Map1.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 8 Then Form1.IgnAnglePoint9Map1.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 9 Then Form1.IgnAnglePoint10Map1.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
+            If x = 0 Then Form1.IgnAnglePoint1Map1.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 1 Then Form1.IgnAnglePoint2Map1.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 2 Then Form1.IgnAnglePoint3Map1.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 3 Then Form1.IgnAnglePoint4Map1.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 4 Then Form1.IgnAnglePoint5Map1.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 5 Then Form1.IgnAnglePoint6Map1.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 6 Then Form1.IgnAnglePoint7Map1.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 7 Then Form1.IgnAnglePoint8Map1.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 8 Then Form1.IgnAnglePoint9Map1.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 9 Then Form1.IgnAnglePoint10Map1.Text = avrDataString.Substring(TempUint32, TempUint16)
         Next
 
         'ign angle map 2
         For x = 0 To 9
             TempUint32 = GetDataPosition(avrDataString, "0b:", x)
             TempUint16 = GetDataLength(avrDataString, TempUint32)
-            If x = 0 Then Form1.IgnAnglePoint1Map2.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 1 Then Form1.IgnAnglePoint2Map2.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 2 Then Form1.IgnAnglePoint3Map2.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 3 Then Form1.IgnAnglePoint4Map2.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 4 Then Form1.IgnAnglePoint5Map2.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 5 Then Form1.IgnAnglePoint6Map2.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 6 Then Form1.IgnAnglePoint7Map2.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 7 Then Form1.IgnAnglePoint8Map2.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 8 Then Form1.IgnAnglePoint9Map2.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 9 Then Form1.IgnAnglePoint10Map2.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
+            If x = 0 Then Form1.IgnAnglePoint1Map2.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 1 Then Form1.IgnAnglePoint2Map2.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 2 Then Form1.IgnAnglePoint3Map2.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 3 Then Form1.IgnAnglePoint4Map2.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 4 Then Form1.IgnAnglePoint5Map2.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 5 Then Form1.IgnAnglePoint6Map2.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 6 Then Form1.IgnAnglePoint7Map2.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 7 Then Form1.IgnAnglePoint8Map2.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 8 Then Form1.IgnAnglePoint9Map2.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 9 Then Form1.IgnAnglePoint10Map2.Text = avrDataString.Substring(TempUint32, TempUint16)
         Next
 
         'ign rpm map 1
         For x = 0 To 9
             TempUint32 = GetDataPosition(avrDataString, "0c:", x)
             TempUint16 = GetDataLength(avrDataString, TempUint32)
-            If x = 0 Then Form1.IgnRpmPoint1Map1.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 1 Then Form1.IgnRpmPoint2Map1.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 2 Then Form1.IgnRpmPoint3Map1.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 3 Then Form1.IgnRpmPoint4Map1.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 4 Then Form1.IgnRpmPoint5Map1.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 5 Then Form1.IgnRpmPoint6Map1.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 6 Then Form1.IgnRpmPoint7Map1.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 7 Then Form1.IgnRpmPoint8Map1.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 8 Then Form1.IgnRpmPoint9Map1.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 9 Then Form1.IgnRpmPoint10Map1.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
+            If x = 0 Then Form1.IgnRpmPoint1Map1.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 1 Then Form1.IgnRpmPoint2Map1.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 2 Then Form1.IgnRpmPoint3Map1.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 3 Then Form1.IgnRpmPoint4Map1.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 4 Then Form1.IgnRpmPoint5Map1.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 5 Then Form1.IgnRpmPoint6Map1.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 6 Then Form1.IgnRpmPoint7Map1.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 7 Then Form1.IgnRpmPoint8Map1.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 8 Then Form1.IgnRpmPoint9Map1.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 9 Then Form1.IgnRpmPoint10Map1.Text = avrDataString.Substring(TempUint32, TempUint16)
         Next
 
         'ign rpm map 2
         For x = 0 To 9
             TempUint32 = GetDataPosition(avrDataString, "0d:", x)
             TempUint16 = GetDataLength(avrDataString, TempUint32)
-            If x = 0 Then Form1.IgnRpmPoint1Map2.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 1 Then Form1.IgnRpmPoint2Map2.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 2 Then Form1.IgnRpmPoint3Map2.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 3 Then Form1.IgnRpmPoint4Map2.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 4 Then Form1.IgnRpmPoint5Map2.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 5 Then Form1.IgnRpmPoint6Map2.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 6 Then Form1.IgnRpmPoint7Map2.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 7 Then Form1.IgnRpmPoint8Map2.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 8 Then Form1.IgnRpmPoint9Map2.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 9 Then Form1.IgnRpmPoint10Map2.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
+            If x = 0 Then Form1.IgnRpmPoint1Map2.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 1 Then Form1.IgnRpmPoint2Map2.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 2 Then Form1.IgnRpmPoint3Map2.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 3 Then Form1.IgnRpmPoint4Map2.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 4 Then Form1.IgnRpmPoint5Map2.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 5 Then Form1.IgnRpmPoint6Map2.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 6 Then Form1.IgnRpmPoint7Map2.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 7 Then Form1.IgnRpmPoint8Map2.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 8 Then Form1.IgnRpmPoint9Map2.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 9 Then Form1.IgnRpmPoint10Map2.Text = avrDataString.Substring(TempUint32, TempUint16)
         Next
 
         'nr of ign points
         TempUint32 = GetDataPosition(avrDataString, "0e:", 0)
         TempUint16 = GetDataLength(avrDataString, TempUint32)
         ' The two counts come from the same line, at indexes 0 and 1.
-        Form1.NrIgnPoints1.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
+        Form1.NrIgnPoints1.Text = avrDataString.Substring(TempUint32, TempUint16)
 
         TempUint32 = GetDataPosition(avrDataString, "0e:", 1)
         TempUint16 = GetDataLength(avrDataString, TempUint32)
-        Form1.NrIgnPoints2.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
+        Form1.NrIgnPoints2.Text = avrDataString.Substring(TempUint32, TempUint16)
 
         'Shift light
         TempUint32 = GetDataPosition(avrDataString, "0f:", 0)
         TempUint16 = GetDataLength(avrDataString, TempUint32)
-        Form1.ShiftLight.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
+        Form1.ShiftLight.Text = avrDataString.Substring(TempUint32, TempUint16)
 
         'Shift kill time
         TempUint32 = GetDataPosition(avrDataString, "10:", 0)
         TempUint16 = GetDataLength(avrDataString, TempUint32)
-        Form1.ShiftKillTime.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
+        Form1.ShiftKillTime.Text = avrDataString.Substring(TempUint32, TempUint16)
 
         'Ign map switch
         TempUint32 = GetDataPosition(avrDataString, "11:", 0)
@@ -1356,27 +1356,27 @@ Module Controller_mod
         'Advance
         TempUint32 = GetDataPosition(avrDataString, "12:", 0)
         TempUint16 = GetDataLength(avrDataString, TempUint32)
-        Form1.Advance.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
+        Form1.Advance.Text = avrDataString.Substring(TempUint32, TempUint16)
 
         'PV map switch
         TempUint32 = GetDataPosition(avrDataString, "13:", 0)
         TempUint16 = GetDataLength(avrDataString, TempUint32)
-        Form1.PvMap.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
+        Form1.PvMap.Text = avrDataString.Substring(TempUint32, TempUint16)
 
         'PV close
         TempUint32 = GetDataPosition(avrDataString, "14:", 0)
         TempUint16 = GetDataLength(avrDataString, TempUint32)
-        Form1.PvClosePosition.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
+        Form1.PvClosePosition.Text = avrDataString.Substring(TempUint32, TempUint16)
 
         'PV open
         TempUint32 = GetDataPosition(avrDataString, "15:", 0)
         TempUint16 = GetDataLength(avrDataString, TempUint32)
-        Form1.PvOpenPosition.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
+        Form1.PvOpenPosition.Text = avrDataString.Substring(TempUint32, TempUint16)
 
         'PV deviation
         TempUint32 = GetDataPosition(avrDataString, "16:", 0)
         TempUint16 = GetDataLength(avrDataString, TempUint32)
-        Form1.Deviation.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
+        Form1.Deviation.Text = avrDataString.Substring(TempUint32, TempUint16)
 
         'PV test
         TempUint32 = GetDataPosition(avrDataString, "17:", 0)
@@ -1388,151 +1388,151 @@ Module Controller_mod
         For x = 0 To 4
             TempUint32 = GetDataPosition(avrDataString, "18:", x)
             TempUint16 = GetDataLength(avrDataString, TempUint32)
-            If x = 0 Then Form1.NrPvPoints1.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 1 Then Form1.NrPvPoints2.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 2 Then Form1.NrPvPoints3.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 3 Then Form1.NrPvPoints4.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 4 Then Form1.NrPvPoints5.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
+            If x = 0 Then Form1.NrPvPoints1.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 1 Then Form1.NrPvPoints2.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 2 Then Form1.NrPvPoints3.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 3 Then Form1.NrPvPoints4.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 4 Then Form1.NrPvPoints5.Text = avrDataString.Substring(TempUint32, TempUint16)
         Next
 
         'PV Angle map 1
         For x = 0 To 7
             TempUint32 = GetDataPosition(avrDataString, "19:", x)
             TempUint16 = GetDataLength(avrDataString, TempUint32)
-            If x = 0 Then Form1.PvAnglePoint1Map1.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 1 Then Form1.PvAnglePoint2Map1.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 2 Then Form1.PvAnglePoint3Map1.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 3 Then Form1.PvAnglePoint4Map1.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 4 Then Form1.PvAnglePoint5Map1.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 5 Then Form1.PvAnglePoint6Map1.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 6 Then Form1.PvAnglePoint7Map1.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 7 Then Form1.PvAnglePoint8Map1.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
+            If x = 0 Then Form1.PvAnglePoint1Map1.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 1 Then Form1.PvAnglePoint2Map1.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 2 Then Form1.PvAnglePoint3Map1.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 3 Then Form1.PvAnglePoint4Map1.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 4 Then Form1.PvAnglePoint5Map1.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 5 Then Form1.PvAnglePoint6Map1.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 6 Then Form1.PvAnglePoint7Map1.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 7 Then Form1.PvAnglePoint8Map1.Text = avrDataString.Substring(TempUint32, TempUint16)
         Next
 
         'PV Angle map 2
         For x = 0 To 7
             TempUint32 = GetDataPosition(avrDataString, "1a:", x)
             TempUint16 = GetDataLength(avrDataString, TempUint32)
-            If x = 0 Then Form1.PvAnglePoint1Map2.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 1 Then Form1.PvAnglePoint2Map2.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 2 Then Form1.PvAnglePoint3Map2.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 3 Then Form1.PvAnglePoint4Map2.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 4 Then Form1.PvAnglePoint5Map2.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 5 Then Form1.PvAnglePoint6Map2.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 6 Then Form1.PvAnglePoint7Map2.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 7 Then Form1.PvAnglePoint8Map2.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
+            If x = 0 Then Form1.PvAnglePoint1Map2.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 1 Then Form1.PvAnglePoint2Map2.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 2 Then Form1.PvAnglePoint3Map2.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 3 Then Form1.PvAnglePoint4Map2.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 4 Then Form1.PvAnglePoint5Map2.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 5 Then Form1.PvAnglePoint6Map2.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 6 Then Form1.PvAnglePoint7Map2.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 7 Then Form1.PvAnglePoint8Map2.Text = avrDataString.Substring(TempUint32, TempUint16)
         Next
 
         'PV Angle map 3
         For x = 0 To 7
             TempUint32 = GetDataPosition(avrDataString, "1b:", x)
             TempUint16 = GetDataLength(avrDataString, TempUint32)
-            If x = 0 Then Form1.PvAnglePoint1Map3.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 1 Then Form1.PvAnglePoint2Map3.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 2 Then Form1.PvAnglePoint3Map3.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 3 Then Form1.PvAnglePoint4Map3.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 4 Then Form1.PvAnglePoint5Map3.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 5 Then Form1.PvAnglePoint6Map3.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 6 Then Form1.PvAnglePoint7Map3.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 7 Then Form1.PvAnglePoint8Map3.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
+            If x = 0 Then Form1.PvAnglePoint1Map3.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 1 Then Form1.PvAnglePoint2Map3.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 2 Then Form1.PvAnglePoint3Map3.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 3 Then Form1.PvAnglePoint4Map3.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 4 Then Form1.PvAnglePoint5Map3.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 5 Then Form1.PvAnglePoint6Map3.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 6 Then Form1.PvAnglePoint7Map3.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 7 Then Form1.PvAnglePoint8Map3.Text = avrDataString.Substring(TempUint32, TempUint16)
         Next
 
         'PV Angle map 4
         For x = 0 To 7
             TempUint32 = GetDataPosition(avrDataString, "1c:", x)
             TempUint16 = GetDataLength(avrDataString, TempUint32)
-            If x = 0 Then Form1.PvAnglePoint1Map4.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 1 Then Form1.PvAnglePoint2Map4.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 2 Then Form1.PvAnglePoint3Map4.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 3 Then Form1.PvAnglePoint4Map4.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 4 Then Form1.PvAnglePoint5Map4.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 5 Then Form1.PvAnglePoint6Map4.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 6 Then Form1.PvAnglePoint7Map4.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 7 Then Form1.PvAnglePoint8Map4.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
+            If x = 0 Then Form1.PvAnglePoint1Map4.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 1 Then Form1.PvAnglePoint2Map4.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 2 Then Form1.PvAnglePoint3Map4.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 3 Then Form1.PvAnglePoint4Map4.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 4 Then Form1.PvAnglePoint5Map4.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 5 Then Form1.PvAnglePoint6Map4.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 6 Then Form1.PvAnglePoint7Map4.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 7 Then Form1.PvAnglePoint8Map4.Text = avrDataString.Substring(TempUint32, TempUint16)
         Next
 
         'PV Angle map 5
         For x = 0 To 7
             TempUint32 = GetDataPosition(avrDataString, "1d:", x)
             TempUint16 = GetDataLength(avrDataString, TempUint32)
-            If x = 0 Then Form1.PvAnglePoint1Map5.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 1 Then Form1.PvAnglePoint2Map5.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 2 Then Form1.PvAnglePoint3Map5.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 3 Then Form1.PvAnglePoint4Map5.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 4 Then Form1.PvAnglePoint5Map5.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 5 Then Form1.PvAnglePoint6Map5.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 6 Then Form1.PvAnglePoint7Map5.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 7 Then Form1.PvAnglePoint8Map5.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
+            If x = 0 Then Form1.PvAnglePoint1Map5.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 1 Then Form1.PvAnglePoint2Map5.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 2 Then Form1.PvAnglePoint3Map5.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 3 Then Form1.PvAnglePoint4Map5.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 4 Then Form1.PvAnglePoint5Map5.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 5 Then Form1.PvAnglePoint6Map5.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 6 Then Form1.PvAnglePoint7Map5.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 7 Then Form1.PvAnglePoint8Map5.Text = avrDataString.Substring(TempUint32, TempUint16)
         Next
 
         'Pv rpm map 1
         For x = 0 To 7
             TempUint32 = GetDataPosition(avrDataString, "1e:", x)
             TempUint16 = GetDataLength(avrDataString, TempUint32)
-            If x = 0 Then Form1.PvRpmPoint1Map1.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 1 Then Form1.PvRpmPoint2Map1.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 2 Then Form1.PvRpmPoint3Map1.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 3 Then Form1.PvRpmPoint4Map1.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 4 Then Form1.PvRpmPoint5Map1.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 5 Then Form1.PvRpmPoint6Map1.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 6 Then Form1.PvRpmPoint7Map1.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 7 Then Form1.PvRpmPoint8Map1.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
+            If x = 0 Then Form1.PvRpmPoint1Map1.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 1 Then Form1.PvRpmPoint2Map1.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 2 Then Form1.PvRpmPoint3Map1.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 3 Then Form1.PvRpmPoint4Map1.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 4 Then Form1.PvRpmPoint5Map1.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 5 Then Form1.PvRpmPoint6Map1.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 6 Then Form1.PvRpmPoint7Map1.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 7 Then Form1.PvRpmPoint8Map1.Text = avrDataString.Substring(TempUint32, TempUint16)
         Next
 
         'Pv rpm map 2
         For x = 0 To 7
             TempUint32 = GetDataPosition(avrDataString, "1f:", x)
             TempUint16 = GetDataLength(avrDataString, TempUint32)
-            If x = 0 Then Form1.PvRpmPoint1Map2.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 1 Then Form1.PvRpmPoint2Map2.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 2 Then Form1.PvRpmPoint3Map2.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 3 Then Form1.PvRpmPoint4Map2.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 4 Then Form1.PvRpmPoint5Map2.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 5 Then Form1.PvRpmPoint6Map2.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 6 Then Form1.PvRpmPoint7Map2.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 7 Then Form1.PvRpmPoint8Map2.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
+            If x = 0 Then Form1.PvRpmPoint1Map2.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 1 Then Form1.PvRpmPoint2Map2.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 2 Then Form1.PvRpmPoint3Map2.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 3 Then Form1.PvRpmPoint4Map2.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 4 Then Form1.PvRpmPoint5Map2.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 5 Then Form1.PvRpmPoint6Map2.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 6 Then Form1.PvRpmPoint7Map2.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 7 Then Form1.PvRpmPoint8Map2.Text = avrDataString.Substring(TempUint32, TempUint16)
         Next
 
         'Pv rpm map 3
         For x = 0 To 7
             TempUint32 = GetDataPosition(avrDataString, "20:", x)
             TempUint16 = GetDataLength(avrDataString, TempUint32)
-            If x = 0 Then Form1.PvRpmPoint1Map3.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 1 Then Form1.PvRpmPoint2Map3.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 2 Then Form1.PvRpmPoint3Map3.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 3 Then Form1.PvRpmPoint4Map3.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 4 Then Form1.PvRpmPoint5Map3.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 5 Then Form1.PvRpmPoint6Map3.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 6 Then Form1.PvRpmPoint7Map3.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 7 Then Form1.PvRpmPoint8Map3.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
+            If x = 0 Then Form1.PvRpmPoint1Map3.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 1 Then Form1.PvRpmPoint2Map3.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 2 Then Form1.PvRpmPoint3Map3.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 3 Then Form1.PvRpmPoint4Map3.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 4 Then Form1.PvRpmPoint5Map3.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 5 Then Form1.PvRpmPoint6Map3.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 6 Then Form1.PvRpmPoint7Map3.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 7 Then Form1.PvRpmPoint8Map3.Text = avrDataString.Substring(TempUint32, TempUint16)
         Next
 
         'Pv rpm map 4
         For x = 0 To 7
             TempUint32 = GetDataPosition(avrDataString, "21:", x)
             TempUint16 = GetDataLength(avrDataString, TempUint32)
-            If x = 0 Then Form1.PvRpmPoint1Map4.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 1 Then Form1.PvRpmPoint2Map4.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 2 Then Form1.PvRpmPoint3Map4.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 3 Then Form1.PvRpmPoint4Map4.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 4 Then Form1.PvRpmPoint5Map4.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 5 Then Form1.PvRpmPoint6Map4.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 6 Then Form1.PvRpmPoint7Map4.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 7 Then Form1.PvRpmPoint8Map4.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
+            If x = 0 Then Form1.PvRpmPoint1Map4.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 1 Then Form1.PvRpmPoint2Map4.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 2 Then Form1.PvRpmPoint3Map4.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 3 Then Form1.PvRpmPoint4Map4.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 4 Then Form1.PvRpmPoint5Map4.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 5 Then Form1.PvRpmPoint6Map4.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 6 Then Form1.PvRpmPoint7Map4.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 7 Then Form1.PvRpmPoint8Map4.Text = avrDataString.Substring(TempUint32, TempUint16)
         Next
 
         'Pv rpm map 5
         For x = 0 To 7
             TempUint32 = GetDataPosition(avrDataString, "22:", x)
             TempUint16 = GetDataLength(avrDataString, TempUint32)
-            If x = 0 Then Form1.PvRpmPoint1Map5.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 1 Then Form1.PvRpmPoint2Map5.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 2 Then Form1.PvRpmPoint3Map5.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 3 Then Form1.PvRpmPoint4Map5.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 4 Then Form1.PvRpmPoint5Map5.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 5 Then Form1.PvRpmPoint6Map5.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 6 Then Form1.PvRpmPoint7Map5.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 7 Then Form1.PvRpmPoint8Map5.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
+            If x = 0 Then Form1.PvRpmPoint1Map5.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 1 Then Form1.PvRpmPoint2Map5.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 2 Then Form1.PvRpmPoint3Map5.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 3 Then Form1.PvRpmPoint4Map5.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 4 Then Form1.PvRpmPoint5Map5.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 5 Then Form1.PvRpmPoint6Map5.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 6 Then Form1.PvRpmPoint7Map5.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 7 Then Form1.PvRpmPoint8Map5.Text = avrDataString.Substring(TempUint32, TempUint16)
         Next
 
         'data error show
@@ -1557,27 +1557,27 @@ Module Controller_mod
 
         TempUint32 = GetDataPosition(avrDataString, "05:", 0)
         TempUint16 = GetDataLength(avrDataString, TempUint32)
-        Form1.StaticAngle.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
+        Form1.StaticAngle.Text = avrDataString.Substring(TempUint32, TempUint16)
 
         ' rev limit
         TempUint32 = GetDataPosition(avrDataString, "06:", 0)
         TempUint16 = GetDataLength(avrDataString, TempUint32)
-        Form1.RevLimit.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
+        Form1.RevLimit.Text = avrDataString.Substring(TempUint32, TempUint16)
 
         ' delay comp
         TempUint32 = GetDataPosition(avrDataString, "07:", 0)
         TempUint16 = GetDataLength(avrDataString, TempUint32)
-        Form1.DelayComp.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
+        Form1.DelayComp.Text = avrDataString.Substring(TempUint32, TempUint16)
 
         ' pulse per rev
         TempUint32 = GetDataPosition(avrDataString, "08:", 0)
         TempUint16 = GetDataLength(avrDataString, TempUint32)
-        Form1.PulsesPerRev.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
+        Form1.PulsesPerRev.Text = avrDataString.Substring(TempUint32, TempUint16)
 
         'ign settings nr
         TempUint32 = GetDataPosition(avrDataString, "09:", 0)
         TempUint16 = GetDataLength(avrDataString, TempUint32)
-        Form1.IgnitionMap.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
+        Form1.IgnitionMap.Text = avrDataString.Substring(TempUint32, TempUint16)
 
         'ign angle map 1
         Dim x As Byte
@@ -1585,84 +1585,84 @@ Module Controller_mod
         For x = 0 To 9
             TempUint32 = GetDataPosition(avrDataString, "0a:", x)
             TempUint16 = GetDataLength(avrDataString, TempUint32)
-            If x = 0 Then Form1.IgnAnglePoint1Map1.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 1 Then Form1.IgnAnglePoint2Map1.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 2 Then Form1.IgnAnglePoint3Map1.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 3 Then Form1.IgnAnglePoint4Map1.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 4 Then Form1.IgnAnglePoint5Map1.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 5 Then Form1.IgnAnglePoint6Map1.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 6 Then Form1.IgnAnglePoint7Map1.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 7 Then Form1.IgnAnglePoint8Map1.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 8 Then Form1.IgnAnglePoint9Map1.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 9 Then Form1.IgnAnglePoint10Map1.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
+            If x = 0 Then Form1.IgnAnglePoint1Map1.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 1 Then Form1.IgnAnglePoint2Map1.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 2 Then Form1.IgnAnglePoint3Map1.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 3 Then Form1.IgnAnglePoint4Map1.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 4 Then Form1.IgnAnglePoint5Map1.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 5 Then Form1.IgnAnglePoint6Map1.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 6 Then Form1.IgnAnglePoint7Map1.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 7 Then Form1.IgnAnglePoint8Map1.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 8 Then Form1.IgnAnglePoint9Map1.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 9 Then Form1.IgnAnglePoint10Map1.Text = avrDataString.Substring(TempUint32, TempUint16)
         Next
 
         'ign angle map 2
         For x = 0 To 9
             TempUint32 = GetDataPosition(avrDataString, "0b:", x)
             TempUint16 = GetDataLength(avrDataString, TempUint32)
-            If x = 0 Then Form1.IgnAnglePoint1Map2.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 1 Then Form1.IgnAnglePoint2Map2.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 2 Then Form1.IgnAnglePoint3Map2.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 3 Then Form1.IgnAnglePoint4Map2.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 4 Then Form1.IgnAnglePoint5Map2.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 5 Then Form1.IgnAnglePoint6Map2.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 6 Then Form1.IgnAnglePoint7Map2.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 7 Then Form1.IgnAnglePoint8Map2.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 8 Then Form1.IgnAnglePoint9Map2.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 9 Then Form1.IgnAnglePoint10Map2.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
+            If x = 0 Then Form1.IgnAnglePoint1Map2.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 1 Then Form1.IgnAnglePoint2Map2.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 2 Then Form1.IgnAnglePoint3Map2.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 3 Then Form1.IgnAnglePoint4Map2.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 4 Then Form1.IgnAnglePoint5Map2.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 5 Then Form1.IgnAnglePoint6Map2.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 6 Then Form1.IgnAnglePoint7Map2.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 7 Then Form1.IgnAnglePoint8Map2.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 8 Then Form1.IgnAnglePoint9Map2.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 9 Then Form1.IgnAnglePoint10Map2.Text = avrDataString.Substring(TempUint32, TempUint16)
         Next
 
         'ign rpm map 1
         For x = 0 To 9
             TempUint32 = GetDataPosition(avrDataString, "0c:", x)
             TempUint16 = GetDataLength(avrDataString, TempUint32)
-            If x = 0 Then Form1.IgnRpmPoint1Map1.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 1 Then Form1.IgnRpmPoint2Map1.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 2 Then Form1.IgnRpmPoint3Map1.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 3 Then Form1.IgnRpmPoint4Map1.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 4 Then Form1.IgnRpmPoint5Map1.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 5 Then Form1.IgnRpmPoint6Map1.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 6 Then Form1.IgnRpmPoint7Map1.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 7 Then Form1.IgnRpmPoint8Map1.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 8 Then Form1.IgnRpmPoint9Map1.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 9 Then Form1.IgnRpmPoint10Map1.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
+            If x = 0 Then Form1.IgnRpmPoint1Map1.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 1 Then Form1.IgnRpmPoint2Map1.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 2 Then Form1.IgnRpmPoint3Map1.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 3 Then Form1.IgnRpmPoint4Map1.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 4 Then Form1.IgnRpmPoint5Map1.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 5 Then Form1.IgnRpmPoint6Map1.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 6 Then Form1.IgnRpmPoint7Map1.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 7 Then Form1.IgnRpmPoint8Map1.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 8 Then Form1.IgnRpmPoint9Map1.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 9 Then Form1.IgnRpmPoint10Map1.Text = avrDataString.Substring(TempUint32, TempUint16)
         Next
 
         'ign rpm map 2
         For x = 0 To 9
             TempUint32 = GetDataPosition(avrDataString, "0d:", x)
             TempUint16 = GetDataLength(avrDataString, TempUint32)
-            If x = 0 Then Form1.IgnRpmPoint1Map2.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 1 Then Form1.IgnRpmPoint2Map2.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 2 Then Form1.IgnRpmPoint3Map2.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 3 Then Form1.IgnRpmPoint4Map2.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 4 Then Form1.IgnRpmPoint5Map2.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 5 Then Form1.IgnRpmPoint6Map2.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 6 Then Form1.IgnRpmPoint7Map2.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 7 Then Form1.IgnRpmPoint8Map2.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 8 Then Form1.IgnRpmPoint9Map2.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
-            If x = 9 Then Form1.IgnRpmPoint10Map2.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
+            If x = 0 Then Form1.IgnRpmPoint1Map2.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 1 Then Form1.IgnRpmPoint2Map2.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 2 Then Form1.IgnRpmPoint3Map2.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 3 Then Form1.IgnRpmPoint4Map2.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 4 Then Form1.IgnRpmPoint5Map2.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 5 Then Form1.IgnRpmPoint6Map2.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 6 Then Form1.IgnRpmPoint7Map2.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 7 Then Form1.IgnRpmPoint8Map2.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 8 Then Form1.IgnRpmPoint9Map2.Text = avrDataString.Substring(TempUint32, TempUint16)
+            If x = 9 Then Form1.IgnRpmPoint10Map2.Text = avrDataString.Substring(TempUint32, TempUint16)
         Next
 
         'nr of ign points
         TempUint32 = GetDataPosition(avrDataString, "0e:", 0)
         TempUint16 = GetDataLength(avrDataString, TempUint32)
-        Form1.NrIgnPoints1.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
+        Form1.NrIgnPoints1.Text = avrDataString.Substring(TempUint32, TempUint16)
 
         TempUint32 = GetDataPosition(avrDataString, "0e:", 1)
         TempUint16 = GetDataLength(avrDataString, TempUint32)
-        Form1.NrIgnPoints2.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
+        Form1.NrIgnPoints2.Text = avrDataString.Substring(TempUint32, TempUint16)
 
         'Shift light
         TempUint32 = GetDataPosition(avrDataString, "0f:", 0)
         TempUint16 = GetDataLength(avrDataString, TempUint32)
-        Form1.ShiftLight.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
+        Form1.ShiftLight.Text = avrDataString.Substring(TempUint32, TempUint16)
 
         'Shift kill time
         TempUint32 = GetDataPosition(avrDataString, "10:", 0)
         TempUint16 = GetDataLength(avrDataString, TempUint32)
-        Form1.ShiftKillTime.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
+        Form1.ShiftKillTime.Text = avrDataString.Substring(TempUint32, TempUint16)
 
         'Ign map switch
         TempUint32 = GetDataPosition(avrDataString, "11:", 0)
@@ -1672,7 +1672,7 @@ Module Controller_mod
         'Advance
         TempUint32 = GetDataPosition(avrDataString, "12:", 0)
         TempUint16 = GetDataLength(avrDataString, TempUint32)
-        Form1.Advance.Text = CStr(avrDataString.Substring(TempUint32, TempUint16))
+        Form1.Advance.Text = avrDataString.Substring(TempUint32, TempUint16)
 
         'data error show
         If dataError = 1 Then
